@@ -1,0 +1,4 @@
+Partial Class frmPrintFormat
+    Inherits System.Windows.Forms.Form
+
+End Class
