@@ -52,7 +52,7 @@ Partial Public Class frmPrintFormat
 	End Sub
 
 	' 入力画面_Loadイベント処理
-	Private Sub frmPrintFormat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub frmPrintFormat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 		Dim Index As Integer
 
