@@ -15,6 +15,7 @@ Friend Module Ui
 
     ''' <summary>Runs the step and returns "caption: text" of each dialog that showed.</summary>
     Function Run(stepToRun As Action, ParamArray answersInOrder() As Action(Of Form)) As List(Of String)
+        If Thread.CurrentThread Is UiThread Then Throw New InvalidOperationException("Ui.Run inside a UI step")
         If UiThread Is Nothing Then
             UiThread = New Thread(Sub()
                                       For Each a As Action In Steps.GetConsumingEnumerable()
