@@ -32,7 +32,7 @@ Partial Class frmKariPass7
         '
         Me.lblDays.Location = New System.Drawing.Point(12, 15)
         Me.lblDays.Name = "lblDays"
-        Me.lblDays.Size = New System.Drawing.Size(420, 40)
+        Me.lblDays.Size = New System.Drawing.Size(614, 40)
         Me.lblDays.TabIndex = 0
         '
         'Label1
@@ -48,12 +48,12 @@ Partial Class frmKariPass7
         Me.txtPass.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txtPass.Location = New System.Drawing.Point(100, 67)
         Me.txtPass.Name = "txtPass"
-        Me.txtPass.Size = New System.Drawing.Size(220, 22)
+        Me.txtPass.Size = New System.Drawing.Size(414, 22)
         Me.txtPass.TabIndex = 2
         '
         'cmdRegist
         '
-        Me.cmdRegist.Location = New System.Drawing.Point(330, 62)
+        Me.cmdRegist.Location = New System.Drawing.Point(524, 62)
         Me.cmdRegist.Name = "cmdRegist"
         Me.cmdRegist.Size = New System.Drawing.Size(102, 32)
         Me.cmdRegist.TabIndex = 3
@@ -61,7 +61,7 @@ Partial Class frmKariPass7
         '
         'cmdTrial
         '
-        Me.cmdTrial.Location = New System.Drawing.Point(218, 140)
+        Me.cmdTrial.Location = New System.Drawing.Point(412, 140)
         Me.cmdTrial.Name = "cmdTrial"
         Me.cmdTrial.Size = New System.Drawing.Size(102, 36)
         Me.cmdTrial.TabIndex = 5
@@ -69,7 +69,7 @@ Partial Class frmKariPass7
         '
         'cmdEnd
         '
-        Me.cmdEnd.Location = New System.Drawing.Point(330, 140)
+        Me.cmdEnd.Location = New System.Drawing.Point(524, 140)
         Me.cmdEnd.Name = "cmdEnd"
         Me.cmdEnd.Size = New System.Drawing.Size(102, 36)
         Me.cmdEnd.TabIndex = 6
@@ -88,7 +88,7 @@ Partial Class frmKariPass7
         Me.AcceptButton = Me.cmdTrial
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(446, 190)
+        Me.ClientSize = New System.Drawing.Size(640, 190)
         Me.Controls.Add(Me.lnkMember)
         Me.Controls.Add(Me.cmdEnd)
         Me.Controls.Add(Me.cmdTrial)
