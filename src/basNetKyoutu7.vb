@@ -263,36 +263,32 @@ Module basNetKyoutu7
 
     ''' <summary>Checks the page at strUpdateURL for a newer version. intMode 1 is the menu's.</summary>
     Public Function Auto_Update7(intMode As Integer) As Integer
-        Dim strPage As String
-        Try
-            Using wc As New System.Net.WebClient With {.Encoding = System.Text.Encoding.UTF8}
-                strPage = wc.DownloadString(strUpdateURL)
-            End Using
-        Catch ex As Exception
-            MessageBox.Show("バージョン情報を取得できませんでした。" & vbCrLf & ex.Message, "バージョンアップ確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Return -1
-        End Try
-        Return Check_Update(strPage, strUpdateURL, intMode)
+        Return Check_Update(Function()
+                                Using wc As New System.Net.WebClient With {.Encoding = System.Text.Encoding.UTF8}
+                                    Return wc.DownloadString(strUpdateURL)
+                                End Using
+                            End Function, strUpdateURL, intMode)
     End Function
 
     ''' <summary>Checks the page of the same name in the folder that the INI names.</summary>
     Public Function Auto_Update7_Local(intMode As Integer) As Integer
         Dim strFolder As String = Get_IniValue("Update", "Folder", "")
+        Return Check_Update(Function() System.IO.File.ReadAllText(strFolder & "\" & Get_AppExeName2() & ".html", System.Text.Encoding.UTF8), strFolder, intMode)
+    End Function
+
+    ''' <summary>
+    ''' Compares the "Version=x.y.z.w" of the page that readPage reads with the running program's:
+    ''' 1 when newer (offering to open strOpen), 0 when not, -1 when there is no page or version.
+    ''' </summary>
+    Private Function Check_Update(readPage As Func(Of String), strOpen As String, intMode As Integer) As Integer
         Dim strPage As String
         Try
-            strPage = System.IO.File.ReadAllText(strFolder & "\" & Get_AppExeName2() & ".html", System.Text.Encoding.UTF8)
+            strPage = readPage()
         Catch ex As Exception
             MessageBox.Show("バージョン情報を取得できませんでした。" & vbCrLf & ex.Message, "バージョンアップ確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return -1
         End Try
-        Return Check_Update(strPage, strFolder, intMode)
-    End Function
 
-    ''' <summary>
-    ''' Compares the page's "Version=x.y.z.w" with the running program's: 1 when newer (offering to
-    ''' open strOpen), 0 when not, -1 when the page holds none.
-    ''' </summary>
-    Private Function Check_Update(strPage As String, strOpen As String, intMode As Integer) As Integer
         Dim m As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(strPage, "Version\s*=\s*(\d+(\.\d+){1,3})")
         If Not m.Success Then
             MessageBox.Show("バージョン情報を読み取れませんでした。", "バージョンアップ確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)

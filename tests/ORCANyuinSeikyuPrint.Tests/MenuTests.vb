@@ -26,22 +26,14 @@ Public Class MenuTests
         Assert.Equal("入院費請求書,みなと病院,おむつ代,自費2,窓口プリンタ", shown)
         Assert.Contains("Jihi1=おむつ代", IO.File.ReadAllText(IniFile))
 
-        Ui.Run(Sub() main.mnuToolPrintFormat.PerformClick(), Ui.Click("cmdInitial"), Ui.Click("cmdCancel"))
+        ResetPrintPositions(main)
         Search(main)
-        Dim printer As String = Nothing, file As String = Nothing
-        Ui.Run(Sub() main.cmdPrintTandoku.PerformClick(),
-               Sub(f)
-                   printer = CType(f, frmPrint).ViewerControl1.PrinterName
-                   file = CType(f, frmPrint).ViewerControl1.Document.FilePath
-                   f.Close()
-               End Sub)
-        Assert.Equal("窓口プリンタ", printer)
-        Using fs = IO.File.OpenRead(file)
-            Dim page = New NPOI.HSSF.UserModel.HSSFWorkbook(fs).GetSheetAt(0)
-            Assert.Equal("入院費請求書", page.GetRow(9).GetCell(1).StringCellValue)
-            Assert.Equal("みなと病院", page.GetRow(5).GetCell(18).StringCellValue)
-            Assert.Equal("　おむつ代", page.GetRow(27).GetCell(24).StringCellValue)
-        End Using
+        Dim viewer = Print(main.cmdPrintTandoku)
+        Assert.Equal("窓口プリンタ", viewer.PrinterName)
+        Dim page = Pages(viewer).GetSheetAt(0)
+        Assert.Equal("入院費請求書", Value(page, "B10"))
+        Assert.Equal("みなと病院", Value(page, "S6"))
+        Assert.Equal("　おむつ代", Value(page, "Y28"))
     End Sub
 
     <Fact>

@@ -1,44 +1,18 @@
-Imports AdvanceSoftware.VBReport8
-Imports NPOI.SS.UserModel
-Imports NPOI.SS.Util
-
 Public Class PrintTests
     Inherits ProgramTest
 
     ''' <summary>Main window after 印字位置設定 > 初期化 and a search of November's bills.</summary>
     Private Function Searched() As frmMain
         Dim main = OpenMain()
-        Ui.Run(Sub() main.mnuToolPrintFormat.PerformClick(),
-               Sub(f)
-                   CType(f, frmPrintFormat).cmdInitial.PerformClick()
-                   CType(f, frmPrintFormat).cmdCancel.PerformClick()
-               End Sub)
+        ResetPrintPositions(main)
         Search(main)
         Return main
-    End Function
-
-    ''' <summary>Clicks the print button and returns the bills the preview got.</summary>
-    Private Function Print(button As Button) As IWorkbook
-        Dim doc As ReportDocument = Nothing
-        Ui.Run(Sub() button.PerformClick(),
-               Sub(f)
-                   doc = CType(f, frmPrint).ViewerControl1.Document
-                   f.Close()
-               End Sub)
-        Using fs = IO.File.OpenRead(doc.FilePath)
-            Return New NPOI.HSSF.UserModel.HSSFWorkbook(fs)
-        End Using
-    End Function
-
-    Private Shared Function Value(sheet As ISheet, address As String) As String
-        Dim ref As New CellReference(address)
-        Return sheet.GetRow(ref.Row)?.GetCell(ref.Col)?.StringCellValue
     End Function
 
     <Fact>
     Sub Print_all_writes_one_bill_page_per_grid_row_at_the_default_addresses()
         Dim main = Searched()
-        Dim book = Print(main.cmdPrint)
+        Dim book = Pages(Print(main.cmdPrint))
 
         Assert.Equal(3, book.NumberOfSheets)
         Assert.Equal(-1, book.GetSheetIndex("入退院請求書"))
@@ -61,7 +35,7 @@ Public Class PrintTests
     Sub Print_one_writes_the_selected_row_s_page_alone()
         Dim main = Searched()
         Ui.Run(Sub() main.dgvData.CurrentCell = main.dgvData.Rows(1).Cells(0))
-        Dim book = Print(main.cmdPrintTandoku)
+        Dim book = Pages(Print(main.cmdPrintTandoku))
 
         Assert.Equal(1, book.NumberOfSheets)
         Assert.Equal("00123", Value(book.GetSheetAt(0), "AB1"))
@@ -85,7 +59,7 @@ Public Class PrintTests
                End Sub)
         Assert.Equal("AB1,H18,AC53", shown)
 
-        Dim page = Print(main.cmdPrint).GetSheetAt(0)
+        Dim page = Pages(Print(main.cmdPrint)).GetSheetAt(0)
         Assert.Equal("18,000", Value(page, "H18"))
         Assert.Null(Value(page, "F18"))
     End Sub

@@ -56,4 +56,32 @@ Public MustInherit Class ProgramTest
     Protected Function Column(main As frmMain, index As Integer) As List(Of String)
         Return Ui.Read(Function() main.dgvData.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).FormattedValue)).ToList())
     End Function
+
+    ''' <summary>印字位置設定 > 初期化, as a user does before the first print.</summary>
+    Protected Sub ResetPrintPositions(main As frmMain)
+        Ui.Run(Sub() main.mnuToolPrintFormat.PerformClick(), Ui.Click("cmdInitial"), Ui.Click("cmdCancel"))
+    End Sub
+
+    ''' <summary>Clicks a print button and returns the preview's viewer as the bills left it.</summary>
+    Protected Function Print(button As Button) As AdvanceSoftware.VBReport8.ViewerControl
+        Dim viewer As AdvanceSoftware.VBReport8.ViewerControl = Nothing
+        Ui.Run(Sub() button.PerformClick(),
+               Sub(f)
+                   viewer = CType(f, frmPrint).ViewerControl1
+                   f.Close()
+               End Sub)
+        Return viewer
+    End Function
+
+    ''' <summary>The bill pages of the workbook that the viewer shows.</summary>
+    Protected Shared Function Pages(viewer As AdvanceSoftware.VBReport8.ViewerControl) As NPOI.SS.UserModel.IWorkbook
+        Using fs = IO.File.OpenRead(viewer.Document.FilePath)
+            Return New NPOI.HSSF.UserModel.HSSFWorkbook(fs)
+        End Using
+    End Function
+
+    Protected Shared Function Value(sheet As NPOI.SS.UserModel.ISheet, address As String) As String
+        Dim ref As New NPOI.SS.Util.CellReference(address)
+        Return sheet.GetRow(ref.Row)?.GetCell(ref.Col)?.StringCellValue
+    End Function
 End Class
