@@ -50,7 +50,7 @@ Module basNetKyoutu7
         Return AppInfo.AssemblyName
     End Function
 
-    Private Function Get_IniFile() As String
+    Friend Function Get_IniFile() As String
         Return Get_AppPath2() & "\" & Get_AppExeName2() & ".ini"
     End Function
 
@@ -130,7 +130,7 @@ Module basNetKyoutu7
         Return -1
     End Function
 
-    Private Function Get_IniValue(strSection As String, strKey As String, strDefault As String) As String
+    Friend Function Get_IniValue(strSection As String, strKey As String, strDefault As String) As String
         Dim sbTmp As New System.Text.StringBuilder(256)
         GetPrivateProfileString(strSection, strKey, strDefault, sbTmp, sbTmp.Capacity, Get_IniFile())
         Return sbTmp.ToString

@@ -6,17 +6,14 @@
 ''' </summary>
 Public Class frmKariPass7
     Private Sub frmKariPass7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim strIniFile As String = Get_AppPath2() & "\" & Get_AppExeName2() & ".ini"
-        Dim sbTmp As New System.Text.StringBuilder(256)
         Dim dtFirst As Date
         Dim intRest As Integer
 
         intUserComplet = -1
 
-        GetPrivateProfileString("Pass", "FirstDay", "", sbTmp, sbTmp.Capacity, strIniFile)
-        If Not Date.TryParseExact(sbTmp.ToString, "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, dtFirst) Then
+        If Not Date.TryParseExact(Get_IniValue("Pass", "FirstDay", ""), "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, dtFirst) Then
             dtFirst = Date.Today
-            WritePrivateProfileString("Pass", "FirstDay", dtFirst.ToString("yyyyMMdd"), strIniFile)
+            WritePrivateProfileString("Pass", "FirstDay", dtFirst.ToString("yyyyMMdd"), Get_IniFile())
         End If
 
         intRest = intFreeDay - (Date.Today - dtFirst).Days
