@@ -4,7 +4,7 @@
 ''' the sample bills are loaded, and no window of an earlier test is open.
 ''' </summary>
 Public MustInherit Class ProgramTest
-    Protected Shared ReadOnly IniFile As String = Get_AppPath2() & "\" & Get_AppExeName2() & ".ini"
+    Protected Shared ReadOnly IniFile As String = Get_IniFile()
 
     Protected Sub New(Optional withOrcaSettings As Boolean = True)
         Ui.Run(Sub()
