@@ -8,17 +8,19 @@ Public Class frmORCADB7
     End Sub
 
     ''' <summary>
-    ''' Only an empty digit count is rejected here; the globals are all assigned before
-    ''' Put_Sys_ORCA2 runs, and the form closes whatever it returns.
+    ''' A digit count that is empty or not a whole number is rejected before any global changes;
+    ''' the globals are all assigned before Put_Sys_ORCA2 runs, and the form closes whatever it
+    ''' returns.
     ''' </summary>
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
-        If txtKeta.TextLength = 0 Then
+        Dim intKeta As Integer
+        If txtKeta.TextLength = 0 OrElse Integer.TryParse(txtKeta.Text, intKeta) = False Then
             MessageBox.Show("桁数を指定して下さい。", "指定エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
 
         strORCAIPAddress = txtIPAdd.Text
-        intORCAKanjyaKeta = Integer.Parse(txtKeta.Text)
+        intORCAKanjyaKeta = intKeta
         strORCA_DBID = txtUser.Text
         strORCA_DBPass = txtPass.Text
 

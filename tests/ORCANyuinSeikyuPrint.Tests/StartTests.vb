@@ -65,14 +65,21 @@ Public Class FirstStartTests
         Assert.Equal({"試用・登録: ", "初回起動: ORCAの接続設定を行って下さい。", "ORCA DB接続設定: ", "指定エラー: 桁数を指定して下さい。", "ORCA DB接続設定: "}, seen)
         Assert.Equal(3, intORCAKaCount)
 
+        ' Digits that are not a number are refused, and cancelling then keeps every setting.
         Dim shown As String = Nothing
-        Ui.Run(Sub() main.mnuToolORCA.PerformClick(),
-               Sub(f)
-                   Dim dlg = CType(f, frmORCADB7)
-                   shown = String.Join(",", dlg.txtIPAdd.Text, dlg.txtUser.Text, dlg.txtPass.Text, dlg.txtKeta.Text)
-                   dlg.cmdCancel.PerformClick()
-               End Sub)
+        seen = Ui.Run(Sub() main.mnuToolORCA.PerformClick(),
+                      Sub(f)
+                          Dim dlg = CType(f, frmORCADB7)
+                          shown = String.Join(",", dlg.txtIPAdd.Text, dlg.txtUser.Text, dlg.txtPass.Text, dlg.txtKeta.Text)
+                          dlg.txtIPAdd.Text = "otherhost"
+                          dlg.txtKeta.Text = "5桁"
+                          dlg.cmdSave.PerformClick()
+                      End Sub,
+                      Ui.Reply(DialogResult.OK),
+                      Ui.Click("cmdCancel"))
+        Assert.Equal({"ORCA DB接続設定: ", "指定エラー: 桁数を指定して下さい。", "ORCA DB接続設定: "}, seen)
         Assert.Equal("localhost,orca,orca,7", shown)
+        Assert.Equal("localhost", strORCAIPAddress)
         Assert.Contains("KanjyaKeta=7", IO.File.ReadAllText(IniFile))
     End Sub
 End Class
