@@ -12,8 +12,8 @@ Public Class frmMain
 		intPrintRowEnd = dgvData.Rows.Count - 1
 
 		Dim frmPri As New frmPrint
-		frmPri.ShowDialog(Me)
 		frmPri.ShowInTaskbar = False
+		frmPri.ShowDialog(Me)
 		frmPri.Dispose()
 	End Sub
 
@@ -27,8 +27,8 @@ Public Class frmMain
         intPrintRowEnd = intRow
 
         Dim frmPri As New frmPrint
-        frmPri.ShowDialog(Me)
         frmPri.ShowInTaskbar = False
+        frmPri.ShowDialog(Me)
         frmPri.Dispose()
 
     End Sub
@@ -331,7 +331,7 @@ Public Class frmMain
 							'病室情報
 							strWork1 = NpgsqlDataRdr.Item("roomnum").ToString().Trim()
 							intCount = strWork1.Length - 2
-							strWork3 = strWork1.Substring(2, intCount)
+							strWork3 = Mid(strWork1, 3)
 							If Is_Numeric(strWork3) Then
 								.Rows(intGrid).Cells(51).Value = Integer.Parse(strWork3)
 							Else
@@ -353,7 +353,9 @@ Public Class frmMain
 		Catch ex As Exception
 			dgvData.Visible = True
 			Cursor.Current = Cursors.Default
-			MessageBox.Show("患者情報:" & NpgsqlDataRdr.Item("ptnum").ToString().Trim() & "-" & NpgsqlDataRdr.Item("name").ToString().Trim() & " " & NpgsqlDataRdr.Item("birthday").ToString & vbCrLf & "病室情報=" & NpgsqlDataRdr.Item("roomnum").ToString().Trim(), "エラー患者情報(この画面をメール下さい)", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+			If NpgsqlDataRdr IsNot Nothing AndAlso NpgsqlDataRdr.IsOnRow Then
+				MessageBox.Show("患者情報:" & NpgsqlDataRdr.Item("ptnum").ToString().Trim() & "-" & NpgsqlDataRdr.Item("name").ToString().Trim() & " " & NpgsqlDataRdr.Item("birthday").ToString & vbCrLf & "病室情報=" & NpgsqlDataRdr.Item("roomnum").ToString().Trim(), "エラー患者情報(この画面をメール下さい)", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+			End If
 			MessageBox.Show(ex.Message, "エラー発生", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 		End Try
 
@@ -701,7 +703,7 @@ Public Class frmMain
 
         'ラベル
         For i = 1 To 10
-            hanteiName = (i - 10) * 2 + 50
+            hanteiName = (i - 1) * 2 + 50
             strPrintData(hanteiName) = strJihiName(i)
         Next
 
@@ -739,7 +741,7 @@ Public Class frmMain
 
             '自費
             For i = 31 To 40
-                hanteiName = (i - 1) * 2 + 51
+                hanteiName = (i - 31) * 2 + 51
                 strPrintData(hanteiName) = .Rows(intWRow).Cells(i).Value.ToString().Trim()
             Next
             strPrintData(70) = .Rows(intWRow).Cells(41).Value.ToString().Trim() '室料差額

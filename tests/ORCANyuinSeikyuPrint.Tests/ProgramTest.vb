@@ -22,8 +22,13 @@ Public MustInherit Class ProgramTest
             WritePrivateProfileString("ORCA", "DBID", "orca", IniFile)
             WritePrivateProfileString("ORCA", "DBPass", "orca", IniFile)
         End If
+        Sql(IO.File.ReadAllText(IO.Path.Combine(Get_AppPath2(), "orca_sample.sql")))
+    End Sub
+
+    ''' <summary>Runs SQL on the ORCA stand-in, as ORCA's own changes to its data would.</summary>
+    Protected Shared Sub Sql(text As String)
         Using conn As New Npgsql.NpgsqlConnection("Host=localhost;Database=orca;Username=orca;Password=orca"),
-              cmd As New Npgsql.NpgsqlCommand(IO.File.ReadAllText(IO.Path.Combine(Get_AppPath2(), "orca_sample.sql")), conn)
+              cmd As New Npgsql.NpgsqlCommand(text, conn)
             conn.Open()
             cmd.ExecuteNonQuery()
         End Using

@@ -43,5 +43,11 @@ Public Class SearchTests
         Assert.Equal("検索結果  0件", Ui.Read(Function() main.GroupBox2.Text))
         Search(main)
         Assert.Equal(3, Column(main, 0).Count)
+
+        ' A bill with no inpatient record has no room number: the row is listed with the room blank.
+        Sql("DELETE FROM tbl_syunou_nyuin WHERE denpnum = 301")
+        Search(main)
+        Assert.Equal("検索結果  3件", Ui.Read(Function() main.GroupBox2.Text))
+        Assert.Equal({"A01", "", "305"}, Column(main, 51))
     End Sub
 End Class
