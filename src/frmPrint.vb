@@ -17,6 +17,7 @@ Public Class frmPrint
 
             'プレビュー
             intRtn = Print_Seikyuusyo()
+            If intRtn <> 0 Then Exit Sub
 
             ' Print_Seikyuusyo must finish before GetDocument, which reads the report it built.
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
@@ -62,6 +63,7 @@ Public Class frmPrint
                 For i = intPrintRowStart To intPrintRowEnd
                     ' 入退院請求書の印刷データの生成
                     intRtn = Set_Print_Data(i)
+                    If intRtn <> 0 Then Return intRtn
 
                     ' 印刷データの設定
                     For j = 1 To 82
@@ -85,10 +87,10 @@ Public Class frmPrint
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Return -1
         End Try
 
-        ' Always returns 0, and errors appear only in a message box, so the caller cannot tell a
-        ' failed build from a good one.
+        ' 0 when every page was built and the report ended; -1 after an error, already shown.
         Return 0
 
     End Function
@@ -182,13 +184,14 @@ Public Class frmPrint
 
                 strPrintData(81) = .Rows(intWRow).Cells(46).FormattedValue.ToString.Trim     '入院日数
 
-                strPrintData(82) = .Rows(intWRow).Cells(43).FormattedValue.ToString.Trim     '特記事項
+                strPrintData(82) = .Rows(intWRow).Cells(43).FormattedValue.ToString.Trim     '消費税再掲2
 
             End With
 
         Catch ex As Exception
-            ' After a failure, the slots not yet filled stay empty, and the page is still written.
+            ' After a failure the row's page is not finished: -1 stops the report.
             MessageBox.Show(ex.Message)
+            Return -1
         End Try
 
         Return 0
