@@ -210,7 +210,6 @@ Public Class frmMain
 		Dim intHCount As Integer = 0
 
 		Dim strWork1 As String, strWork3 As String
-		Dim intCount As Integer = 0
 		Dim strRoomNum As String = ""
 
         Try
@@ -330,7 +329,6 @@ Public Class frmMain
 
 							'病室情報
 							strWork1 = NpgsqlDataRdr.Item("roomnum").ToString().Trim()
-							intCount = strWork1.Length - 2
 							strWork3 = Mid(strWork1, 3)
 							If Is_Numeric(strWork3) Then
 								.Rows(intGrid).Cells(51).Value = Integer.Parse(strWork3)

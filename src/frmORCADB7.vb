@@ -14,7 +14,7 @@ Public Class frmORCADB7
     ''' </summary>
     Private Sub cmdSave_Click(sender As Object, e As EventArgs) Handles cmdSave.Click
         Dim intKeta As Integer
-        If txtKeta.TextLength = 0 OrElse Integer.TryParse(txtKeta.Text, intKeta) = False Then
+        If Integer.TryParse(txtKeta.Text, intKeta) = False Then
             MessageBox.Show("桁数を指定して下さい。", "指定エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
