@@ -1,4 +1,0 @@
-Partial Class frmPrintFormat
-    Inherits System.Windows.Forms.Form
-
-End Class
