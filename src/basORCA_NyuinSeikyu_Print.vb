@@ -92,7 +92,6 @@ Module basORCA_NyuinSeikyu_Print
         Dim strIniFile As String
         Dim strDataDirectory As String
         Dim strKey As String = ""
-        Dim strDefault As String = ""
 
         strDataDirectory = Get_AppPath2()
         If strDataDirectory.EndsWith("\") = False Then
@@ -102,7 +101,6 @@ Module basORCA_NyuinSeikyu_Print
 
         For intChk = 1 To 10
             strKey = "Jihi" & intChk.ToString
-            strDefault = "自費" & intChk.ToString
             intRtn = WritePrivateProfileString("Option", strKey, strJihiName(intChk), strIniFile)
         Next
 
@@ -130,13 +128,10 @@ Module basORCA_NyuinSeikyu_Print
         Put_Sys_Format = 0
         Dim intRtn As Integer = 0
         Dim intChk As Integer = 0
-        Dim sbTmp As New System.Text.StringBuilder
         Dim strIniFile As String
         Dim strDataDirectory As String
         Dim strKey As String = ""
-        Dim strDefault As String = ""
 
-        sbTmp.Capacity = 256
         strDataDirectory = Get_AppPath2()
         If strDataDirectory.EndsWith("\") = False Then
             strDataDirectory += "\"

@@ -4,9 +4,6 @@ Public Class frmMain
 	End Sub
 
 	Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
-		Dim intRtn As Integer = 0
-		Dim intRow As Integer = 0
-
 		If dgvData.Rows.Count = 0 Then Exit Sub
 		intPrintRowStart = 0
 		intPrintRowEnd = dgvData.Rows.Count - 1
@@ -18,7 +15,6 @@ Public Class frmMain
 	End Sub
 
     Private Sub cmdPrintTandoku_Click(sender As Object, e As EventArgs) Handles cmdPrintTandoku.Click
-        Dim intRtn As Integer = 0
         Dim intRow As Integer = 0
         If dgvData.Rows.Count = 0 Then Exit Sub
 
@@ -145,8 +141,6 @@ Public Class frmMain
 	End Sub
 
 	Private Sub mnuHelpAbout_Click(sender As Object, e As EventArgs) Handles mnuHelpAbout.Click
-		Dim intRtn As Integer = 0
-
 		Dim frmAbout As New frmAbout2
 		frmAbout.ShowInTaskbar = False
 		frmAbout.ShowDialog(Me)
@@ -155,7 +149,6 @@ Public Class frmMain
 	End Sub
 
 	Private Sub mnuHelpManual_Click(sender As Object, e As EventArgs) Handles mnuHelpManual.Click
-		Dim intRtn As Integer = 0
 		System.Diagnostics.Process.Start(Get_AppPath2() & "\manual.pdf")
 	End Sub
 
@@ -175,8 +168,6 @@ Public Class frmMain
 	End Sub
 
 	Private Sub mnuToolOption_Click(sender As Object, e As EventArgs) Handles mnuToolOption.Click
-		Dim intRtn As Integer = 0
-
 		Dim frmOpt As New frmOption
 		frmOpt.ShowInTaskbar = False
 		frmOpt.ShowDialog(Me)
@@ -185,8 +176,6 @@ Public Class frmMain
 	End Sub
 
 	Private Sub mnuToolORCA_Click(sender As Object, e As EventArgs) Handles mnuToolORCA.Click
-		Dim intRtn As Integer = 0
-
 		Dim frmORCA As New frmORCADB7
 		frmORCA.ShowInTaskbar = False
 		frmORCA.ShowDialog(Me)
@@ -194,8 +183,6 @@ Public Class frmMain
 	End Sub
 
 	Private Sub mnuToolPrintFormat_Click(sender As Object, e As EventArgs) Handles mnuToolPrintFormat.Click
-		Dim intRtn As Integer = 0
-
         Dim frmFormat As New frmPrintFormat
         frmFormat.ShowInTaskbar = False
         frmFormat.ShowDialog(Me)
@@ -210,7 +197,6 @@ Public Class frmMain
 		Dim intHCount As Integer = 0
 
 		Dim strWork1 As String, strWork3 As String
-		Dim strRoomNum As String = ""
 
         Try
             Cursor.Current = Cursors.WaitCursor
@@ -362,7 +348,6 @@ Public Class frmMain
 	End Function
 
 	Private Function Set_Grid() As Integer
-		Dim intRtn As Integer = 0
 		Dim i As Integer
 
 		Cursor.Current = Cursors.WaitCursor
@@ -671,7 +656,6 @@ Public Class frmMain
 	End Function
 
 	Private Function Set_Print_Data(intWRow As Integer) As Integer
-		Dim intRtn As Integer = 0
 		Dim i As Integer = 0
 		Dim hanteiName As Integer = 0
 

@@ -4,10 +4,6 @@ Public Class frmPrint
         Handles MyBase.Load
 
         Dim intRtn As Integer = 0
-        Dim strPrintFormat(10) As String
-        Dim strPrintData(20) As String
-        Dim icnt As Integer = 0
-        Dim strExcelFile As String = Get_AppPath2() + "\入退院請求書.xls"
 
         Try
             Me.WindowState = FormWindowState.Maximized
@@ -41,8 +37,6 @@ Public Class frmPrint
         '   入院請求書を作製する
 
         Dim intRtn As Integer = 0 ' 返値
-        Dim intWPage As Integer = 0 ' 印刷ページ数
-        Dim intWRow As Integer = 0 ' 印刷行数
 
         Dim i As Integer = 0 ' 汎用カウンター・ポインタ
         Dim j As Integer = 0 ' 汎用カウンター・ポインタ
@@ -56,8 +50,6 @@ Public Class frmPrint
                 .Report.Start("入退院請求書")
                 .Report.File()
                 .Page.Start("入退院請求書", "1")
-                intWPage += 1 ' ページカウント
-                intWRow = 1
 
                 '印刷
                 For i = intPrintRowStart To intPrintRowEnd
@@ -104,7 +96,6 @@ Public Class frmPrint
 
         Dim i As Integer            'カウンター
         Dim col As Integer          'カウンター
-        Dim intKhnCnt As Integer    '患者数
 
         Dim strStart As String = ""
         Dim strEnd As String = ""
