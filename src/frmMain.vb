@@ -84,10 +84,10 @@ Public Class frmMain
 			strProductID2 = "K"
 			intPassHoushiki = 1
 			strMemberHP = "http://www.vendor-site.example/pass/2017/member_orca_nyuinseikyu_print.htm"
-			Dim frmPass3 As New frmKariPass7
-			frmPass3.ShowInTaskbar = False
-            frmPass3.ShowDialog(Me)
-            frmPass3.Dispose()
+			Dim frmPass As New frmKariPass7
+			frmPass.ShowInTaskbar = False
+            frmPass.ShowDialog(Me)
+            frmPass.Dispose()
 
             strComLine = Get_CommandLine()
             If strComLine.Length > 0 Then
@@ -657,7 +657,7 @@ Public Class frmMain
 
 	Private Function Set_Print_Data(intWRow As Integer) As Integer
 		Dim i As Integer = 0
-		Dim hanteiName As Integer = 0
+		Dim col As Integer = 0
 
 		'１次配列クリア
 		For i = 1 To 100
@@ -685,8 +685,8 @@ Public Class frmMain
 
         'ラベル
         For i = 1 To 10
-            hanteiName = (i - 1) * 2 + 50
-            strPrintData(hanteiName) = strJihiName(i)
+            col = (i - 1) * 2 + 50
+            strPrintData(col) = strJihiName(i)
         Next
 
         With dgvData
@@ -715,16 +715,16 @@ Public Class frmMain
 
             '内訳
             For i = 10 To 24
-                hanteiName = (i - 10) * 2 + 19
-                strPrintData(hanteiName) = .Rows(intWRow).Cells(i).Value.ToString().Trim()
+                col = (i - 10) * 2 + 19
+                strPrintData(col) = .Rows(intWRow).Cells(i).Value.ToString().Trim()
 
             Next
             strPrintData(49) = .Rows(intWRow).Cells(25).Value.ToString().Trim()
 
             '自費
             For i = 31 To 40
-                hanteiName = (i - 31) * 2 + 51
-                strPrintData(hanteiName) = .Rows(intWRow).Cells(i).Value.ToString().Trim()
+                col = (i - 31) * 2 + 51
+                strPrintData(col) = .Rows(intWRow).Cells(i).Value.ToString().Trim()
             Next
             strPrintData(70) = .Rows(intWRow).Cells(41).Value.ToString().Trim() '室料差額
             strPrintData(71) = .Rows(intWRow).Cells(42).Value.ToString().Trim() '自費

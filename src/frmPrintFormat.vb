@@ -12,11 +12,11 @@ Partial Public Class frmPrintFormat
 	Private Sub cmdInitial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdInitial.Click
 
 		Dim Index As Integer
-		Dim lngRtn As Integer
+		Dim intRtn As Integer
 
 		' Must run before the loop, which copies the refreshed strPrintFormat values into the
 		' boxes.
-		lngRtn = Put_Sys_Format_First()
+		intRtn = Put_Sys_Format_First()
 
 		For Index = 1 To 82
 			GroupBox1.Controls.Item("txtData" & Index.ToString("00")).Text = strPrintFormat(Index)
@@ -28,7 +28,7 @@ Partial Public Class frmPrintFormat
 	Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
 
 		Dim Index As Integer
-		Dim lngRtn As Integer
+		Dim intRtn As Integer
 
 		' データ初期化
 		For Index = 1 To 100
@@ -45,7 +45,7 @@ Partial Public Class frmPrintFormat
 		Next
 
 		' 印刷書式情報登録
-		lngRtn = Put_Sys_Format()
+		intRtn = Put_Sys_Format()
 
 		Me.Close()
 
