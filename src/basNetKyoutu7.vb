@@ -172,7 +172,7 @@ Module basNetKyoutu7
     Public Function Create_Connection_Npgsql() As String
         Dim csb As New Npgsql.NpgsqlConnectionStringBuilder With {
             .Host = strORCAIPAddress,
-            .Port = 5432,
+            .Port = Npgsql.NpgsqlConnection.DefaultPort,
             .Database = "orca",
             .Username = strORCA_DBID,
             .Password = strORCA_DBPass
