@@ -128,23 +128,23 @@ Public Class frmPrint
             Next
 
             With frmMain.dgvData
-                strPrintData(1) = .Rows(intWRow).Cells(0).Value.ToString.Trim      '請求額
-                strPrintData(7) = .Rows(intWRow).Cells(48).Value.ToString.Trim     '患者番号
-                strPrintData(8) = .Rows(intWRow).Cells(49).Value.ToString.Trim     '患者氏名
-                strPrintData(9) = .Rows(intWRow).Cells(50).Value.ToString.Trim     '請求番号
+                strPrintData(1) = .Rows(intWRow).Cells(0).Value.ToString.Trim      '欄外患者番号
+                strPrintData(7) = .Rows(intWRow).Cells(48).Value.ToString.Trim     '送付先郵便番号
+                strPrintData(8) = .Rows(intWRow).Cells(49).Value.ToString.Trim     '送付先住所
+                strPrintData(9) = .Rows(intWRow).Cells(50).Value.ToString.Trim     '送付先名
 
-                strPrintData(11) = .Rows(intWRow).Cells(1).Value.ToString.Trim     '調整額
+                strPrintData(11) = .Rows(intWRow).Cells(1).Value.ToString.Trim     'ご利用者名
 
                 ' CDate throws if the start or end cell is empty or not a date, which stops
                 ' filling this row.
                 strStart = Convert_Date_Wareki(CDate(.Rows(intWRow).Cells(8).Value), 1)
                 strEnd = Convert_Date_Wareki(CDate(.Rows(intWRow).Cells(9).Value), 1)
 
-                strPrintData(12) = strStart & " ～ " & strEnd            '対象期間
-                strPrintData(13) = .Rows(intWRow).Cells(46).FormattedValue.ToString     '入院日数
-                strPrintData(14) = .Rows(intWRow).Cells(7).Value.ToString.Trim     '入院年月日
+                strPrintData(12) = strStart & " ～ " & strEnd            '請求期間
+                strPrintData(13) = .Rows(intWRow).Cells(46).FormattedValue.ToString     '請求額
+                strPrintData(14) = .Rows(intWRow).Cells(7).Value.ToString.Trim     '保険種別
 
-                strPrintData(17) = .Rows(intWRow).Cells(51).Value.ToString.Trim    '幅広支払い区分
+                strPrintData(17) = .Rows(intWRow).Cells(51).Value.ToString.Trim    '病室情報
 
                 For i = 10 To 24
                     ' Grid cells 10 to 24 fill odd slots 19 to 47; for example, cell 12 lands in
@@ -153,27 +153,27 @@ Public Class frmPrint
                     strPrintData(col) = CStr(.Rows(intWRow).Cells(i).FormattedValue)
                 Next
 
-                strPrintData(49) = CStr(.Rows(intWRow).Cells(25).FormattedValue)     '請求額
+                strPrintData(49) = CStr(.Rows(intWRow).Cells(25).FormattedValue)     '合計点数
 
                 For i = 31 To 40
                     col = (i - 31) * 2 + 51
                     strPrintData(col) = .Rows(intWRow).Cells(i).FormattedValue.ToString.Trim
                 Next
 
-                strPrintData(70) = .Rows(intWRow).Cells(41).FormattedValue.ToString.Trim     '医療費
-                strPrintData(71) = .Rows(intWRow).Cells(42).FormattedValue.ToString.Trim     '自己負担額
-                strPrintData(72) = .Rows(intWRow).Cells(43).FormattedValue.ToString.Trim     '保険金額
-                strPrintData(73) = .Rows(intWRow).Cells(27).FormattedValue.ToString.Trim     '入院基本料
-                strPrintData(74) = .Rows(intWRow).Cells(29).FormattedValue.ToString.Trim     '食事基準額
-                strPrintData(75) = .Rows(intWRow).Cells(28).FormattedValue.ToString.Trim     '食事療養費
-                strPrintData(76) = .Rows(intWRow).Cells(30).FormattedValue.ToString.Trim     '生活療養費
-                strPrintData(77) = .Rows(intWRow).Cells(47).FormattedValue.ToString.Trim     '入院料計
+                strPrintData(70) = .Rows(intWRow).Cells(41).FormattedValue.ToString.Trim     '室料差額
+                strPrintData(71) = .Rows(intWRow).Cells(42).FormattedValue.ToString.Trim     '自費合計
+                strPrintData(72) = .Rows(intWRow).Cells(43).FormattedValue.ToString.Trim     '消費税再掲
+                strPrintData(73) = .Rows(intWRow).Cells(27).FormattedValue.ToString.Trim     '食事療養費
+                strPrintData(74) = .Rows(intWRow).Cells(29).FormattedValue.ToString.Trim     '食事負担
+                strPrintData(75) = .Rows(intWRow).Cells(28).FormattedValue.ToString.Trim     '生活療養費
+                strPrintData(76) = .Rows(intWRow).Cells(30).FormattedValue.ToString.Trim     '生活負担
+                strPrintData(77) = .Rows(intWRow).Cells(47).FormattedValue.ToString.Trim     '保険負担割
 
-                strPrintData(78) = .Rows(intWRow).Cells(26).FormattedValue.ToString.Trim     '食事負担額
-                strPrintData(79) = .Rows(intWRow).Cells(44).FormattedValue.ToString.Trim     '特別療養費
-                strPrintData(80) = .Rows(intWRow).Cells(45).FormattedValue.ToString.Trim     'その他公費
+                strPrintData(78) = .Rows(intWRow).Cells(26).FormattedValue.ToString.Trim     '保険負担金
+                strPrintData(79) = .Rows(intWRow).Cells(44).FormattedValue.ToString.Trim     '公費負担金
+                strPrintData(80) = .Rows(intWRow).Cells(45).FormattedValue.ToString.Trim     '調整金
 
-                strPrintData(81) = .Rows(intWRow).Cells(46).FormattedValue.ToString.Trim     '入院日数
+                strPrintData(81) = .Rows(intWRow).Cells(46).FormattedValue.ToString.Trim     '今回請求額
 
                 strPrintData(82) = .Rows(intWRow).Cells(43).FormattedValue.ToString.Trim     '消費税再掲2
 
